@@ -5,9 +5,9 @@ Public Class Form_Acquired_Histo
         SaveFileDialog1.Filter = "Comma Seperated Values (*.csv)|*.csv|All Files (*.*)|*.*"
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             If SaveFileDialog1.CheckPathExists Then
-                ' The True argument appends, so saving to an existing file adds this text after
-                ' what the file already holds.
-                Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, True)
+                ' The False argument overwrites, so saving to an existing file, once the dialog's
+                ' overwrite prompt is confirmed, replaces what the file held.
+                Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, False)
                 objWriter.WriteLine(Text_Acqired_Histo.Text)
                 objWriter.Close()
             End If
@@ -18,6 +18,6 @@ Public Class Form_Acquired_Histo
     ''' Copies the same CSV text that the save button writes.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        My.Computer.Clipboard.SetText(Text_Acqired_Histo.Text)
+        If Text_Acqired_Histo.Text <> "" Then My.Computer.Clipboard.SetText(Text_Acqired_Histo.Text)
     End Sub
 End Class

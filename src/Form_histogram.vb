@@ -57,8 +57,8 @@ Public Class Form_histogram
         Next
         If Acquire_histo Then
             ' Each tick subtracts the time span covered by the tags just read, converted to
-            ' seconds through Resolution.
-            Acquire_time = Acquire_time - ((TagTime1(TagsTotal - 1) - TagTime1(0)) * Form_Main.Resolution)
+            ' seconds through Resolution. A read with no tags covers no time.
+            If TagsTotal > 0 Then Acquire_time = Acquire_time - ((TagTime1(TagsTotal - 1) - TagTime1(0)) * Form_Main.Resolution)
             Me.Text_Acq_time_remaining.Text = Acquire_time.ToString & " s"
             If Acquire_time < 0 Then
                 ' This must be cleared before the table loop below, because that loop only zeroes

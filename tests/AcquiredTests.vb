@@ -35,14 +35,22 @@ Public Class AcquiredTests
     End Sub
 
     <Fact>
-    Sub Save_appends_the_CSV_text_to_the_chosen_file()
+    Sub A_read_without_tags_takes_no_acquisition_time()
+        Open_viewer().Numeric_Acq_t.Value = 0.1D
+        Histogram.Button_Acquire_Histo.PerformClick()
+        Tick(1)
+        Assert.Equal("0.1 s", Histogram.Text_Acq_time_remaining.Text)
+    End Sub
+
+    <Fact>
+    Sub Save_writes_the_CSV_text_over_the_chosen_file()
         Dim file = IO.Path.GetTempFileName()
         IO.File.WriteAllText(file, "earlier" & vbLf)
         Acquire().SaveFileDialog1.FileName = file
         Using Answer_dialogs(Function(dialog) dialog.AcceptButton)
             Acquired.Button1.PerformClick()
         End Using
-        Assert.Equal("earlier" & vbLf & Acquired.Text_Acqired_Histo.Text & Environment.NewLine, IO.File.ReadAllText(file))
+        Assert.Equal(Acquired.Text_Acqired_Histo.Text & Environment.NewLine, IO.File.ReadAllText(file))
         IO.File.Delete(file)
     End Sub
 
@@ -60,5 +68,7 @@ Public Class AcquiredTests
     Sub Copy_puts_the_CSV_text_on_the_clipboard()
         Acquire().Button2.PerformClick()
         Assert.Equal(Acquired.Text_Acqired_Histo.Text, Clipboard.GetText())
+        Acquired.Text_Acqired_Histo.Text = ""
+        Acquired.Button2.PerformClick()
     End Sub
 End Class
