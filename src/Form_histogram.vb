@@ -192,7 +192,7 @@ Public Class Form_histogram
         adjust_delays()
     End Sub
 
-    Private Function adjust_delays() As Integer
+    Private Sub adjust_delays()
         'Adjusts delay settings of the time tagger
         For k = 1 To Form_Main.No_channels
             Dim tmp_delay As Integer
@@ -201,7 +201,7 @@ Public Class Form_histogram
             tmp_delay = tmp_delay + Form_Main.Hist_time_shift(k)
             Form_Main.myTagger.SetDelay(k, tmp_delay)
         Next
-    End Function
+    End Sub
 
     Private Sub Button_Acquire_Histo_Click(sender As Object, e As EventArgs) Handles Button_Acquire_Histo.Click
         ' The button caption doubles as the acquisition state.
